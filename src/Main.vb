@@ -119,8 +119,8 @@ Public Class Main
 
         tbInteraction.Text &= ControlChars.CrLf & ControlChars.CrLf & "Done."
 
-        ' These four lines undo WaitPrompt. Leaving any out keeps the form disabled or the wait
-        ' cursor showing.
+        ' Focus returns to the address box; the last three lines undo WaitPrompt. Leaving any of
+        ' them out keeps the form disabled or the wait cursor showing.
         tbEmail.Focus()
         Cursor.Current = Cursors.Default
         Me.Enabled = True
@@ -150,8 +150,7 @@ Public Class Main
             .Enabled = False
             .lProgress.Visible = True
             .lProgress.Text = prompt
-            ' Centres the label. For a 334x35 label in the 461x464 client area, x = 63.5 and y =
-            ' 214.5, which convert to 64 and 214 because halves round to even.
+            ' Centres the label in the client area.
             .lProgress.Location = New Point((.ClientSize.Width - .lProgress.Width) / 2, (.ClientSize.Height - .lProgress.Height) / 2)
             .lProgress.BringToFront()
             ' Refresh paints the prompt at once, because the work that follows runs on this thread
